@@ -33,6 +33,23 @@ Partial Public Class MainForm
     Public Msg_YesNo
 
 
+    Public Sub New()
+        InitializeComponent()
+
+        iro_RiskN = Color.FromArgb(204, 255, 204)
+        iro_RiskY = Color.FromArgb(255, 204, 229)
+        iro_Dame = Color.FromArgb(255, 128, 128)
+        iro_Check = Color.FromArgb(255, 255, 153)
+        iro_OK = Color.FromArgb(204, 229, 255)
+        iro_Go = Color.FromArgb(229, 204, 255)
+
+        ' Column 0 is the row's weight (Sato 2015), column 1 its 0/1 answer; row 0 is unused.
+        RiskData = New Integer(,) {{0, 0}, {3, 0}, {3, 0}, {5, 0}, {1, 0}, {4, 0}, {2, 0}, {4, 0}}
+        ' HAL score: honeycombing, age > 75, LDH > 222, 1 point each.
+        HALData = New Integer(,) {{0, 0}, {1, 0}, {1, 0}, {1, 0}}
+    End Sub
+
+
     Private Sub ToolStripAbout_Click(sender As Object, e As EventArgs)
         MsgBox1B.Label1_1B.Text = "＊　ToolStripAbout_Click "
         MsgBox1B.Label2_1B.Text = "ToolStripAbout_Click"
@@ -41,7 +58,7 @@ Partial Public Class MainForm
     End Sub
 
 
-    Private Sub Main_Load(sender As Object, e As EventArgs)
+    Private Sub Main_Load(sender As Object, e As EventArgs) Handles Me.Load
         Call Clear_Button()
     End Sub
 
