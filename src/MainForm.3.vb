@@ -139,9 +139,9 @@ Partial Public Class MainForm
         VC_JRS2014S = "" : VC_JRS2001S = "" : VC_BaldwinS = ""
         pVC_JRS2014S = "" : pVC_JRS2001S = "" : pVC_BaldwinS = ""
         temp_D = 0
-        ' Only 1 selects the men's equations; every other value, including unset, uses the
-        ' women's.
-        If Sex_in = 1 Then   'Men
+        ' Only 1 (女性) selects the women's equations; every other value, including unset, uses
+        ' the men's.
+        If Sex_in = 1 Then   'Women
             If Age_in < 17 Or Age_in > 93 Then
                 VC_JRS2014S = ":年齢"
                 pVC_JRS2014S = "17- 93 yrs "
@@ -150,7 +150,7 @@ Partial Public Class MainForm
                 pVC_JRS2014S = " 96- 250 cm"
             Else
                 ' The table is indexed directly by age, so it needs a row for every age from 17 to
-                ' 93. Column 6 is used for men and column 5 for women.
+                ' 93. Column 6 is used for women and column 5 for men.
                 Mspline = spiroJRS2014(Age_in, 6)
                 Mspline /= 10000
                 ' A zero table entry is reported as an error instead of being used in the
@@ -193,7 +193,7 @@ Partial Public Class MainForm
                 VC_Baldwin = Math.Round(VC_Baldwin, 0, MidpointRounding.AwayFromZero)
                 VC_BaldwinS = Keta_Moji(VC_Baldwin, 0)
             End If
-        Else                     'Women
+        Else                     'Men
             If Age_in < 17 Or Age_in > 90 Then
                 VC_JRS2014S = ":年齢"
                 pVC_JRS2014S = "17- 90 yrs "
