@@ -84,7 +84,7 @@ Partial Public Class MainForm
 
 
     Private Sub Label_11_Sansyou_Click(sender As Object, e As EventArgs) Handles Label_11_Sansyou.Click
-        temp_S = "https://pubmed.ncbi.nlm.nih.gov/25352311/l"
+        temp_S = "https://pubmed.ncbi.nlm.nih.gov/25352311/"
         Msg_Label_1 = "National Library of Medicine"
         Msg_Label_2 = "リンク先"
         Msg_ButtonText = "閉じる"
