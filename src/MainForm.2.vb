@@ -147,6 +147,13 @@ Partial Public Class MainForm
         For i As Integer = 1 To 7
             RiskData(i, 1) = 0
         Next
+        Score10.Text = 0 : Score10.ForeColor = Color.Black
+        Score20.Text = 0 : Score20.ForeColor = Color.Black
+        Score30.Text = 0 : Score30.ForeColor = Color.Black
+        Score40.Text = 0 : Score40.ForeColor = Color.Black
+        Score50.Text = 0 : Score50.ForeColor = Color.Black
+        Score60.Text = 0 : Score60.ForeColor = Color.Black
+        Score70.Text = 0 : Score70.ForeColor = Color.Black
         Button_11.BackColor = Color.White
         Button_21.BackColor = Color.White
         Button_31.BackColor = Color.White

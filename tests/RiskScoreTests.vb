@@ -42,4 +42,15 @@ Public Class RiskScoreTests
         Assert.Equal("16", Text("Score00"))
         Assert.Equal(Iro("iro_Dame"), Colour("Score00"))
     End Sub
+
+    <Fact>
+    Public Sub Clear_ZeroesEveryRowScore_AndTheTotal()
+        Click("Button_11")
+        Click("Button_31")
+        Click("Button_Clear")
+
+        Assert.Equal({"0", "0", "0", "0", "0", "0", "0", "0"},
+                     {Text("Score10"), Text("Score20"), Text("Score30"), Text("Score40"), Text("Score50"), Text("Score60"), Text("Score70"), Text("Score00")})
+        Assert.Equal(Color.Black, Find("Score30").ForeColor)
+    End Sub
 End Class
