@@ -43,7 +43,7 @@ Partial Public Class MainForm
                     Button_21.ForeColor = Color.Gray
                     Button_21.BackColor = Color.White
                     Button_22.ForeColor = Color.Black
-                    Button_22.BackColor = iro_RiskY
+                    Button_22.BackColor = iro_RiskN
                 End If
 
             Case 3
@@ -51,7 +51,7 @@ Partial Public Class MainForm
                 ' before the call. The score text still comes from the stored answer.
                 If temp_B = 1 Then
                     Button_31.ForeColor = Color.Black
-                    Button_31.BackColor = iro_RiskN
+                    Button_31.BackColor = iro_RiskY
                     Button_32.ForeColor = Color.Gray
                     Button_32.BackColor = Color.White
                     Score30.Text = RiskData(GyoNo, 0) * RiskData(GyoNo, 1)
@@ -60,14 +60,14 @@ Partial Public Class MainForm
                     Button_31.ForeColor = Color.Gray
                     Button_31.BackColor = Color.White
                     Button_32.ForeColor = Color.Black
-                    Button_32.BackColor = iro_RiskY
+                    Button_32.BackColor = iro_RiskN
                     Score30.Text = RiskData(GyoNo, 0) * RiskData(GyoNo, 1)
                     Score30.ForeColor = Color.Black
                 End If
             Case 4
                 If temp_B = 1 Then
                     Button_41.ForeColor = Color.Black
-                    Button_41.BackColor = iro_RiskN
+                    Button_41.BackColor = iro_RiskY
                     Button_42.ForeColor = Color.Gray
                     Button_42.BackColor = Color.White
                     Score40.Text = RiskData(GyoNo, 0) * RiskData(GyoNo, 1)
@@ -76,14 +76,14 @@ Partial Public Class MainForm
                     Button_41.ForeColor = Color.Gray
                     Button_41.BackColor = Color.White
                     Button_42.ForeColor = Color.Black
-                    Button_42.BackColor = iro_RiskY
+                    Button_42.BackColor = iro_RiskN
                     Score40.Text = RiskData(GyoNo, 0) * RiskData(GyoNo, 1)
                     Score40.ForeColor = Color.Black
                 End If
             Case 5
                 If temp_B = 1 Then
                     Button_51.ForeColor = Color.Black
-                    Button_51.BackColor = iro_RiskN
+                    Button_51.BackColor = iro_RiskY
                     Button_52.ForeColor = Color.Gray
                     Button_52.BackColor = Color.White
                     Score50.Text = RiskData(GyoNo, 0) * RiskData(GyoNo, 1)
@@ -92,14 +92,14 @@ Partial Public Class MainForm
                     Button_51.ForeColor = Color.Gray
                     Button_51.BackColor = Color.White
                     Button_52.ForeColor = Color.Black
-                    Button_52.BackColor = iro_RiskY
+                    Button_52.BackColor = iro_RiskN
                     Score50.Text = RiskData(GyoNo, 0) * RiskData(GyoNo, 1)
                     Score50.ForeColor = Color.Black
                 End If
             Case 6
                 If temp_B = 1 Then
                     Button_61.ForeColor = Color.Black
-                    Button_61.BackColor = iro_RiskN
+                    Button_61.BackColor = iro_RiskY
                     Button_62.ForeColor = Color.Gray
                     Button_62.BackColor = Color.White
                     Score60.Text = RiskData(GyoNo, 0) * RiskData(GyoNo, 1)
@@ -108,14 +108,14 @@ Partial Public Class MainForm
                     Button_61.ForeColor = Color.Gray
                     Button_61.BackColor = Color.White
                     Button_62.ForeColor = Color.Black
-                    Button_62.BackColor = iro_RiskY
+                    Button_62.BackColor = iro_RiskN
                     Score60.Text = RiskData(GyoNo, 0) * RiskData(GyoNo, 1)
                     Score60.ForeColor = Color.Black
                 End If
             Case 7
                 If temp_B = 1 Then
                     Button_71.ForeColor = Color.Black
-                    Button_71.BackColor = iro_RiskN
+                    Button_71.BackColor = iro_RiskY
                     Button_72.ForeColor = Color.Gray
                     Button_72.BackColor = Color.White
                     Score70.Text = RiskData(GyoNo, 0) * RiskData(GyoNo, 1)
@@ -124,7 +124,7 @@ Partial Public Class MainForm
                     Button_71.ForeColor = Color.Gray
                     Button_71.BackColor = Color.White
                     Button_72.ForeColor = Color.Black
-                    Button_72.BackColor = iro_RiskY
+                    Button_72.BackColor = iro_RiskN
                     Score70.Text = RiskData(GyoNo, 0) * RiskData(GyoNo, 1)
                     Score70.ForeColor = Color.Black
                 End If
