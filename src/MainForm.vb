@@ -219,6 +219,7 @@ Partial Public Class MainForm
         End If
     End Sub
     Private Sub TextBox_Age_Leave(sender As Object, ByVal e As EventArgs) 'タブキーDown以外
+        temp_S = Kazu_Dake(sender.Text)
         ' "*" is the not-a-number marker and leaves age at 0.
         If temp_S = "*" Then 'temp_S: Postaか testtextbox　の中身
             Age_in = 0
