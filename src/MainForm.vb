@@ -119,9 +119,8 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub TabControl_Main_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl_MainForm.Click
-        ' temp_S must already hold the selected tab name, which the Click handler sets.
-        If temp_S = "TabPage_HAL" Then
+    Private Sub TabControl_Main_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl_MainForm.SelectedIndexChanged
+        If TabControl_MainForm.SelectedTab.Name = "TabPage_HAL" Then
             ' Rows 1 and 3 are reset to 0. Row 2 flags age over 75, and GyoNo is left at 2.
             GyoNo = 1
             HALData(GyoNo, 1) = 0
