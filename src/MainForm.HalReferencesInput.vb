@@ -91,7 +91,7 @@ Partial Public Class MainForm
         Msg_ButtonColor = iro_Go
         Call Link_Kakunin()
     End Sub
-    Private Sub Label_12_Click(sender As Object, e As EventArgs) Handles Label_12_Sansyou.Click
+    Private Sub Label_12_Sansyou_Click(sender As Object, e As EventArgs) Handles Label_12_Sansyou.Click
         temp_S = "https://www.google.com/url?sa=t&source=web&rct=j&opi=89978449&url=https://mhlw-grants.niph.go.jp/system/files/report_pdf/202011065A-buntan5.pdf&ved=2ahUKEwjvlN-Up5eVAxVTin0EHe1WAuc4ChAWegQINBAB&usg=AOvVaw0ECGc7qEd9zwEaaOE26SPm"
         Msg_Label_1 = "厚生労働科学研究費補助金 分担研究報告書"
         Msg_Label_2 = "ダウンロード先"
@@ -107,7 +107,7 @@ Partial Public Class MainForm
         Msg_ButtonColor = iro_Go
         Call Link_Kakunin()
     End Sub
-    Private Sub Label4_Click(sender As Object, e As EventArgs) Handles Label_14_Sansyou.Click
+    Private Sub Label_14_Sansyou_Click(sender As Object, e As EventArgs) Handles Label_14_Sansyou.Click
 
         temp_S = "https://www.hama-med.ac.jp/mt_files/f010fa1d2be0f26f7908e59787bd5a38.pdf"
         Msg_Label_1 = "HAL スコア"

@@ -119,7 +119,7 @@ Partial Public Class MainForm
         End If
     End Sub
 
-    Private Sub TabControl_Main_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl_MainForm.SelectedIndexChanged
+    Private Sub TabControl_MainForm_SelectedIndexChanged(sender As Object, e As EventArgs) Handles TabControl_MainForm.SelectedIndexChanged
         If TabControl_MainForm.SelectedTab.Name = "TabPage_HAL" Then
             ' Rows 1 and 3 are reset to 0. Row 2 flags age over 75, and GyoNo is left at 2.
             GyoNo = 1

@@ -15,7 +15,7 @@ Public NotInheritable Class MsgBox1B
         Me.Text = String.Format("確認", applicationTitle)
     End Sub
 
-    Private Sub Button1_1B_Click(sender As Object, e As EventArgs) Handles Button10_1B.Click
+    Private Sub Button10_1B_Click(sender As Object, e As EventArgs) Handles Button10_1B.Click
         Me.Close()
     End Sub
 End Class

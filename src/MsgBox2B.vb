@@ -3,7 +3,7 @@ Imports System.IO
 Public NotInheritable Class MsgBox2B
     Dim Msg_YesNo = "はい、いいえ"
 
-    Private Sub MsgBox2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub MsgBox2B_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim appTitle As String
         If My.Application.Info.Title <> "" Then
             appTitle = My.Application.Info.Title
