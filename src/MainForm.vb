@@ -28,7 +28,7 @@ Partial Public Class MainForm
     Private ScoreTotal
     Private DuBois_BSA
     Private temp_S As String
-    Private temp_D, temp_D1, temp_D2 As Double
+    Private temp_D As Double
     Private iro_Dame
     Public Msg_YesNo
 
@@ -113,8 +113,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub TabControl_MainForm_Clicked(sender As Object, e As EventArgs) Handles TabControl_MainForm.Click
-        temp_S = CType(TabControl_MainForm.SelectedTab, System.Windows.Forms.TabPage).Name
-        If temp_S = "TabPage_Tojiru" Then
+        If TabControl_MainForm.SelectedTab.Name = "TabPage_Tojiru" Then
             Application.Exit()
         End If
     End Sub
@@ -206,8 +205,8 @@ Partial Public Class MainForm
     End Function
 
     Private Sub TextBox_Age_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        ' Only digits and backspace (Chr(8)) are accepted, so no decimal point can be typed.
-        If Not ("0"c <= e.KeyChar And e.KeyChar <= "9"c) And e.KeyChar <> Chr(8) Then
+        ' Only digits and backspace are accepted, so no decimal point can be typed.
+        If Not ("0"c <= e.KeyChar And e.KeyChar <= "9"c) And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
@@ -284,9 +283,7 @@ Partial Public Class MainForm
 
         ' DuBois area = 0.007184 × weight^0.425 × height^0.725 (kg, cm). For 70 kg and 170 cm this
         ' is about 1.81.
-        temp_D1 = Mekata_h ^ 0.425
-        temp_D2 = Setake_h ^ 0.725
-        DuBois_BSA = (temp_D1 * temp_D2) * 0.007184
+        DuBois_BSA = (Mekata_h ^ 0.425 * Setake_h ^ 0.725) * 0.007184
 
         Label_pVC_Baldwin.Text = Keta_Moji(DuBois_BSA, 3)
         Return
@@ -294,7 +291,7 @@ Partial Public Class MainForm
     End Sub
 
     Private Sub TextBox_Setake_Calc_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs)
-        If Not ("0"c <= e.KeyChar And e.KeyChar <= "9"c) And e.KeyChar <> Chr(8) Then
+        If Not ("0"c <= e.KeyChar And e.KeyChar <= "9"c) And e.KeyChar <> ControlChars.Back Then
             e.Handled = True
         End If
     End Sub
