@@ -243,7 +243,7 @@ Partial Public Class MainForm
     End Sub
 #End Region
 
-#Region "年代行動評価"
+#Region "HALスコア"
     Private Sub Button11_HAL_Click(sender As Object, e As EventArgs) Handles Button11_HAL.Click
         GyoNo = 1
         RiskYN = 1
@@ -290,10 +290,6 @@ Partial Public Class MainForm
         Button31_HAL.BackColor = Color.White
         ScoreAll_HAL()
     End Sub
-
-#End Region
-
-#Region "Designer"
 
 #End Region
 
